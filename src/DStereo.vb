@@ -100,7 +100,7 @@ Public Class DStereo
                 ' One FileOk handler serves both buttons, and svar picks the mode. When
                 ' generating, the settings go to a fixed file beside the generator, and the chosen
                 ' bmp name becomes the result path.
-                FileOpen(1, Application.StartupPath + "\Dstereo\Configuration_DStereo.txt", OpenMode.Output)
+                FileOpen(1, Application.StartupPath + "\DStereo\Configuration_DStereo.txt", OpenMode.Output)
             End If
             ' Each value line follows its label line. Keep this sequence of pairs intact, since
             ' moving or dropping a line shifts every later value.
