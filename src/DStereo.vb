@@ -102,111 +102,113 @@ Public Class DStereo
                 ' bmp name becomes the result path.
                 FileOpen(1, Application.StartupPath + "\DStereo\Configuration_DStereo.txt", OpenMode.Output)
             End If
-            ' Each value line follows its label line. Keep this sequence of pairs intact, since
-            ' moving or dropping a line shifts every later value.
-            PrintLine(1, "Emplacement du fichier de profondeurs (nom, 399 caractères max):")
-            PrintLine(1, img.ImageLocation)
-            PrintLine(1, "Emplacement du fichier de papier peint (nom, 399 caractères max):")
-            If galea = False Then
-                PrintLine(1, pp.ImageLocation)
-            Else
-                PrintLine(1, "_aleatoire")
-            End If
-            PrintLine(1, "Emplacement de sauvegarde du résultat (nom, 399 caractères max):")
-            If svar = False Then
-                PrintLine(1, "sirds.bmp")
-            Else
-                PrintLine(1, savefile.FileName)
-            End If
+            Try
+                ' Each value line follows its label line. Keep this sequence of pairs intact, since
+                ' moving or dropping a line shifts every later value.
+                PrintLine(1, "Emplacement du fichier de profondeurs (nom, 399 caractères max):")
+                PrintLine(1, img.ImageLocation)
+                PrintLine(1, "Emplacement du fichier de papier peint (nom, 399 caractères max):")
+                If galea = False Then
+                    PrintLine(1, pp.ImageLocation)
+                Else
+                    PrintLine(1, "_aleatoire")
+                End If
+                PrintLine(1, "Emplacement de sauvegarde du résultat (nom, 399 caractères max):")
+                If svar = False Then
+                    PrintLine(1, "sirds.bmp")
+                Else
+                    PrintLine(1, savefile.FileName)
+                End If
 
-            PrintLine(1, "largeur du résultat (9999 pour automatique):")
-            If Options.laut.Checked = True Then
-                ' 9999 asks for automatic size, as the label line states.
-                PrintLine(1, "9999")
-            Else
-                ' CInt throws on empty or non-numeric text, which ends the handler before
-                ' FileClose.
-                PrintLine(1, CInt(Options.li.Text).ToString())
-            End If
-            PrintLine(1, "hauteur du résultat (9999 pour automatique):")
-            If Options.haut.Checked = True Then
-                PrintLine(1, "9999")
-            Else
-                PrintLine(1, CInt(Options.hi.Text).ToString())
-            End If
-            PrintLine(1, "Vision parallèle / croisée (p/c ou P/C):")
-            If Options.vc.Checked = True Then
-                PrintLine(1, "c")
-            Else
-                PrintLine(1, "p")
-            End If
-            PrintLine(1, "Generation aléatoire du motif: r: min:")
-            PrintLine(1, motif.rmin.Value.ToString()) 'useless mais pour garder la cohérence de structure de fichier de config
-            PrintLine(1, "r: max:")
-            PrintLine(1, motif.rmax.Value.ToString())
-            PrintLine(1, "r: pitch:")
-            PrintLine(1, motif.rpitch.Value.ToString())
-            PrintLine(1, "g: min:")
-            PrintLine(1, motif.gmin.Value.ToString())
-            PrintLine(1, "g: max:")
-            PrintLine(1, motif.gmax.Value.ToString())
-            PrintLine(1, "g: pitch:")
-            PrintLine(1, motif.gpitch.Value.ToString())
-            PrintLine(1, "b: min:")
-            PrintLine(1, motif.bmin.Value.ToString())
-            PrintLine(1, "b: max:")
-            PrintLine(1, motif.bmax.Value.ToString())
-            PrintLine(1, "b: pitch:")
-            PrintLine(1, motif.bpitch.Value.ToString())
+                PrintLine(1, "largeur du résultat (9999 pour automatique):")
+                If Options.laut.Checked = True Then
+                    ' 9999 asks for automatic size, as the label line states.
+                    PrintLine(1, "9999")
+                Else
+                    ' CInt throws on empty or non-numeric text; Finally still closes the file.
+                    PrintLine(1, CInt(Options.li.Text).ToString())
+                End If
+                PrintLine(1, "hauteur du résultat (9999 pour automatique):")
+                If Options.haut.Checked = True Then
+                    PrintLine(1, "9999")
+                Else
+                    PrintLine(1, CInt(Options.hi.Text).ToString())
+                End If
+                PrintLine(1, "Vision parallèle / croisée (p/c ou P/C):")
+                If Options.vc.Checked = True Then
+                    PrintLine(1, "c")
+                Else
+                    PrintLine(1, "p")
+                End If
+                PrintLine(1, "Generation aléatoire du motif: r: min:")
+                PrintLine(1, motif.rmin.Value.ToString()) 'useless mais pour garder la cohérence de structure de fichier de config
+                PrintLine(1, "r: max:")
+                PrintLine(1, motif.rmax.Value.ToString())
+                PrintLine(1, "r: pitch:")
+                PrintLine(1, motif.rpitch.Value.ToString())
+                PrintLine(1, "g: min:")
+                PrintLine(1, motif.gmin.Value.ToString())
+                PrintLine(1, "g: max:")
+                PrintLine(1, motif.gmax.Value.ToString())
+                PrintLine(1, "g: pitch:")
+                PrintLine(1, motif.gpitch.Value.ToString())
+                PrintLine(1, "b: min:")
+                PrintLine(1, motif.bmin.Value.ToString())
+                PrintLine(1, "b: max:")
+                PrintLine(1, motif.bmax.Value.ToString())
+                PrintLine(1, "b: pitch:")
+                PrintLine(1, motif.bpitch.Value.ToString())
 
 
-            PrintLine(1, "Largeur du motif:")
-            ' A random pattern takes its size from the motif fields. A loaded pattern uses its
-            ' image size, so pp.Image must be set when galea is False.
-            If galea = True Then
-                PrintLine(1, CInt(motif.ml.Text).ToString())
-            Else
-                PrintLine(1, pp.Image.Width.ToString())
-            End If
-            PrintLine(1, "Hauteur du motif:")
-            If galea = True Then
-                PrintLine(1, CInt(motif.mh.Text).ToString())
-            Else
-                PrintLine(1, pp.Image.Height.ToString())
-            End If
-            PrintLine(1, "Amortissement de la profondeur:")
-            PrintLine(1, Options.amortissement.Value.ToString())
-            PrintLine(1, "haute précision (hd) (O ou o : oui; tout autre caractère : non (recommandé) )")
-            If Options.mhd.Checked = True Then
-                PrintLine(1, "o")
-            Else
-                PrintLine(1, "n")
-            End If
-            PrintLine(1, "antialiasing (nombre de fois):")
-            PrintLine(1, Options.antialiasing.Value.ToString())
-            PrintLine(1, "tracé de gauche à droite (O ou o : oui; tout autre caractère : non [tracé en partant du milieu]):")
-            If Options.gad.Checked = True Then
-                PrintLine(1, "o")
-            Else
-                PrintLine(1, "n")
-            End If
-            PrintLine(1, "Decalage du motif initial (nombre positif, 9999 pour automatique et 9998 pour aléatoire):")
-            ' dpp text is read only when neither automatic (9999) nor random (9998) is checked.
-            If Options.dpppd.Checked Then
-                PrintLine(1, "9999")
-            ElseIf Options.dalea.Checked Then
-                PrintLine(1, "9998")
-            Else
-                PrintLine(1, CInt(Options.dpp.Text))
-            End If
-            PrintLine(1, "Reporter Chaque pixel à Pmax (O ou o : oui (recommandé) ; tout autre caractère : non)")
-            If Options.rp.Checked Then
-                PrintLine(1, "o")
-            Else
-                PrintLine(1, "n")
-            End If
-            PrintLine(1, "------Fin du fichier de Configuration------")
-            FileClose(1)
+                PrintLine(1, "Largeur du motif:")
+                ' A random pattern takes its size from the motif fields. A loaded pattern uses its
+                ' image size, so pp.Image must be set when galea is False.
+                If galea = True Then
+                    PrintLine(1, CInt(motif.ml.Text).ToString())
+                Else
+                    PrintLine(1, pp.Image.Width.ToString())
+                End If
+                PrintLine(1, "Hauteur du motif:")
+                If galea = True Then
+                    PrintLine(1, CInt(motif.mh.Text).ToString())
+                Else
+                    PrintLine(1, pp.Image.Height.ToString())
+                End If
+                PrintLine(1, "Amortissement de la profondeur:")
+                PrintLine(1, Options.amortissement.Value.ToString())
+                PrintLine(1, "haute précision (hd) (O ou o : oui; tout autre caractère : non (recommandé) )")
+                If Options.mhd.Checked = True Then
+                    PrintLine(1, "o")
+                Else
+                    PrintLine(1, "n")
+                End If
+                PrintLine(1, "antialiasing (nombre de fois):")
+                PrintLine(1, Options.antialiasing.Value.ToString())
+                PrintLine(1, "tracé de gauche à droite (O ou o : oui; tout autre caractère : non [tracé en partant du milieu]):")
+                If Options.gad.Checked = True Then
+                    PrintLine(1, "o")
+                Else
+                    PrintLine(1, "n")
+                End If
+                PrintLine(1, "Decalage du motif initial (nombre positif, 9999 pour automatique et 9998 pour aléatoire):")
+                ' dpp text is read only when neither automatic (9999) nor random (9998) is checked.
+                If Options.dpppd.Checked Then
+                    PrintLine(1, "9999")
+                ElseIf Options.dalea.Checked Then
+                    PrintLine(1, "9998")
+                Else
+                    PrintLine(1, CInt(Options.dpp.Text))
+                End If
+                PrintLine(1, "Reporter Chaque pixel à Pmax (O ou o : oui (recommandé) ; tout autre caractère : non)")
+                If Options.rp.Checked Then
+                    PrintLine(1, "o")
+                Else
+                    PrintLine(1, "n")
+                End If
+                PrintLine(1, "------Fin du fichier de Configuration------")
+            Finally
+                FileClose(1)
+            End Try
             ' Saving a configuration stops here without launching anything.
             If svar = False Then
                 Exit Sub

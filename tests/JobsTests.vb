@@ -98,6 +98,11 @@ Public Class JobsTests
         Assert.Equal("Emplacement du fichier de profondeurs (nom, 399 caractères max):", lines(0))
         Assert.Equal({depth, "_aleatoire", "sirds.bmp", "9999", "9999", "p", "0", "255", "1", "0", "255", "1", "0", "255", "1", "250", "500", "10", "n", "8", "n", "9999", "o"}, Values(lines))
         Assert.Equal("------Fin du fichier de Configuration------", lines(46))
+        ' A width left empty fails that save, and the next one still writes.
+        OptionsDialog().laut.Checked = False
+        Assert.ThrowsAny(Of Exception)(Sub() SaveConfiguration(main))
+        OptionsDialog().laut.Checked = True
+        Assert.Equal(lines, SaveConfiguration(main))
     End Sub
 
     <Fact>
