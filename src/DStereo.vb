@@ -56,11 +56,12 @@ Public Class DStereo
         Dim ap As DialogResult
         ap = openfile.ShowDialog()
         If ap = Windows.Forms.DialogResult.OK Then
+            pp.ImageLocation = openfile.FileName()
+            pp.Load()
+            ' alea and galea change only after Load succeeds, so a failed load keeps the random pattern.
             alea.Visible = False
             ' galea False makes FileOk write pp's path and image size instead of random settings.
             galea = False
-            pp.ImageLocation = openfile.FileName()
-            pp.Load()
         End If
     End Sub
 
