@@ -37,7 +37,7 @@ Public Class DStereo
 
     Private Sub charger_map_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles charger_map.Click
         openfile.Title = "Open an image"
-        openfile.Filter = "Images (*.bmp, *.jpg, *.gif, *.png,*.tga,*.tiff, ...)|*.bmp*;*.jpg;*.gif;*.png;*.jpeg;*.lbm;*.pcx:*.pnm;*.tga;*.tiff;*.xcf;*.xpm;*.xv|Tous les fichiers (*.*)|*.*"
+        openfile.Filter = "Images (*.bmp, *.jpg, *.gif, *.png,*.tga,*.tiff, ...)|*.bmp*;*.jpg;*.gif;*.png;*.jpeg;*.lbm;*.pcx;*.pnm;*.tga;*.tiff;*.xcf;*.xpm;*.xv|Tous les fichiers (*.*)|*.*"
         openfile.FileName = ""
         Dim ap As DialogResult
         ap = openfile.ShowDialog()
@@ -51,7 +51,7 @@ Public Class DStereo
 
     Private Sub charger_motif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles charger_motif.Click
         openfile.Title = "Open an image"
-        openfile.Filter = "Images (*.bmp, *.jpg, *.gif, *.png,*.tga,*.tiff, ...)|*.bmp;*.jpg;*.gif;*.png;*.jpeg;*.lbm;*.pcx:*.pnm;*.tga;*.tiff;*.xcf;*.xpm;*.xv|Tous les fichiers (*.*)|*.*"
+        openfile.Filter = "Images (*.bmp, *.jpg, *.gif, *.png,*.tga,*.tiff, ...)|*.bmp;*.jpg;*.gif;*.png;*.jpeg;*.lbm;*.pcx;*.pnm;*.tga;*.tiff;*.xcf;*.xpm;*.xv|Tous les fichiers (*.*)|*.*"
         openfile.FileName = ""
         Dim ap As DialogResult
         ap = openfile.ShowDialog()
