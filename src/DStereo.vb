@@ -58,7 +58,7 @@ Public Class DStereo
         If ap = Windows.Forms.DialogResult.OK Then
             pp.ImageLocation = openfile.FileName()
             pp.Load()
-            ' alea and galea change only after Load succeeds, so a failed load keeps the random pattern.
+            ' alea and galea change only after Load succeeds, so a failed load leaves the pattern choice as it was.
             alea.Visible = False
             ' galea False makes FileOk write pp's path and image size instead of random settings.
             galea = False
