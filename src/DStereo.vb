@@ -4,7 +4,7 @@ Public Class DStereo
     Public generation As Boolean = False
 
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub DStereo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'dialogues de choix des paramètres par défaut
         motif.rmin.Value = 0
         motif.rmax.Value = 255
