@@ -39,9 +39,7 @@ Public Class DStereo
         openfile.Title = "Open an image"
         openfile.Filter = "Images (*.bmp, *.jpg, *.gif, *.png,*.tga,*.tiff, ...)|*.bmp*;*.jpg;*.gif;*.png;*.jpeg;*.lbm;*.pcx;*.pnm;*.tga;*.tiff;*.xcf;*.xpm;*.xv|Tous les fichiers (*.*)|*.*"
         openfile.FileName = ""
-        Dim ap As DialogResult
-        ap = openfile.ShowDialog()
-        If ap = Windows.Forms.DialogResult.OK Then
+        If openfile.ShowDialog() = Windows.Forms.DialogResult.OK Then
             img.ImageLocation = openfile.FileName
             img.Load()
             ' imge is set only after Load succeeds, so a failed load leaves it unchanged.
@@ -53,10 +51,8 @@ Public Class DStereo
         openfile.Title = "Open an image"
         openfile.Filter = "Images (*.bmp, *.jpg, *.gif, *.png,*.tga,*.tiff, ...)|*.bmp;*.jpg;*.gif;*.png;*.jpeg;*.lbm;*.pcx;*.pnm;*.tga;*.tiff;*.xcf;*.xpm;*.xv|Tous les fichiers (*.*)|*.*"
         openfile.FileName = ""
-        Dim ap As DialogResult
-        ap = openfile.ShowDialog()
-        If ap = Windows.Forms.DialogResult.OK Then
-            pp.ImageLocation = openfile.FileName()
+        If openfile.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            pp.ImageLocation = openfile.FileName
             pp.Load()
             ' alea and galea change only after Load succeeds, so a failed load leaves the pattern choice as it was.
             alea.Visible = False
